@@ -1,0 +1,24 @@
+Public Class Form5
+
+    Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonEdit_Click(sender As Object, e As EventArgs) Handles ButtonEdit.Click
+        Dim index As Integer
+
+        If RadioButtonRemovePDFFileFromProject.Checked = True Then
+            ' Yes means remove the file; No means move it.
+            Me.DialogResult = DialogResult.Yes
+        Else
+            Me.DialogResult = DialogResult.No
+            index = NumericUpDown1.Value
+            ' The shift, from -24 to 24, goes back through the main form's control.
+            FormMain.NumericUpDownText.Value = index
+            NumericUpDown1.Value = 0
+        End If
+
+        Me.Close()
+    End Sub
+End Class
