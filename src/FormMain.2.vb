@@ -49,9 +49,9 @@ Partial Public Class FormMain
             TempString = Str(TempNumber)
             TempString2 = Trim(TempString)
             If (TempNumber >= 10.0) Then
-                TempString = Left(TempString2, 5)
+                TempString = Strings.Left(TempString2, 5)
             Else
-                TempString = Left(TempString2, 4)
+                TempString = Strings.Left(TempString2, 4)
             End If
             LabelInchesFromBottom.Text = "Inches From Bottom (Min = 0.0 Max = " + TempString + ")"
             If (CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
@@ -78,9 +78,9 @@ Partial Public Class FormMain
         TempString = Str(TempNumber)
         TempString2 = Trim(TempString)
         If (TempNumber >= 10.0) Then
-            TempString = Left(TempString2, 5)
+            TempString = Strings.Left(TempString2, 5)
         Else
-            TempString = Left(TempString2, 4)
+            TempString = Strings.Left(TempString2, 4)
         End If
         LabelInchesFromBottom.Text = "Inches From Bottom (Min = 0.0 Max = " + TempString + ")"
         If (CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
@@ -116,7 +116,7 @@ Partial Public Class FormMain
                     LabelWidthInPixels = 175
                     LabelColumns = 4
                     LabelsSpaceBetween = 25
-                    TempString = Left(MaskedTextBoxInchesFromBottom.Text, 2)
+                    TempString = Strings.Left(MaskedTextBoxInchesFromBottom.Text, 2)
                     TempString2 = Trim(TempString)
                     LabelNumber = TempString2
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
@@ -139,7 +139,7 @@ Partial Public Class FormMain
                     LabelWidthInPixels = 262
                     LabelColumns = 3
                     LabelsSpaceBetween = 4
-                    TempString = Left(MaskedTextBoxInchesFromBottom.Text, 2)
+                    TempString = Strings.Left(MaskedTextBoxInchesFromBottom.Text, 2)
                     TempString2 = Trim(TempString)
                     LabelNumber = TempString2
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
@@ -240,7 +240,7 @@ Partial Public Class FormMain
                     LabelWidthInPixels = 175
                     LabelColumns = 4
                     LabelsSpaceBetween = 25
-                    TempString = Left(MaskedTextBoxInchesFromBottom.Text, 2)
+                    TempString = Strings.Left(MaskedTextBoxInchesFromBottom.Text, 2)
                     TempString2 = Trim(TempString)
                     LabelNumber = TempString2
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
@@ -271,7 +271,7 @@ Partial Public Class FormMain
                     LabelWidthInPixels = 262
                     LabelColumns = 3
                     LabelsSpaceBetween = 4
-                    TempString = Left(MaskedTextBoxInchesFromBottom.Text, 2)
+                    TempString = Strings.Left(MaskedTextBoxInchesFromBottom.Text, 2)
                     OutputString = Trim(TempString)
                     LabelNumber = OutputString
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)

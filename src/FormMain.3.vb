@@ -1,10 +1,6 @@
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Private TempString2 As String
-    Private TempString3 As String
-    Private TempString4 As String
-
     ''' <summary>
     ''' HasMorePages is never set here, so it stays at its default of False and each print run
     ''' produces a single page. OutputString is drawn as it stands when this event fires; this
