@@ -88,8 +88,8 @@ Partial Class Form5
         'NumericUpDown1
         '
         Me.NumericUpDown1.Location = New System.Drawing.Point(160, 90)
-        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {24, 0, 0, 0})
-        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {24, 0, 0, -2147483648})
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(44, 22)
         Me.NumericUpDown1.TabIndex = 2

@@ -14,7 +14,7 @@ Public Class Form5
         Else
             Me.DialogResult = DialogResult.No
             index = NumericUpDown1.Value
-            ' The shift, from -24 to 24, goes back through the main form's control.
+            ' The shift, from -20 to 20 as NumericUpDownText allows, goes back through the main form's control.
             FormMain.NumericUpDownText.Value = index
             NumericUpDown1.Value = 0
         End If
