@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
@@ -36,6 +34,8 @@ Partial Public Class FormMain
 
         Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As System.Drawing.Graphics
             Dim Page As System.Drawing.Graphics = MyBase.OnStartPage(document, e)
+            ' Mono hands the same Graphics to every page of a run, so the scale is set anew.
+            Page.ResetTransform()
             Page.ScaleTransform(PointsPerHundredth, PointsPerHundredth)
             Return Page
         End Function

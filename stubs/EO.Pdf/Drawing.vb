@@ -1,6 +1,5 @@
 ' Stand-in for the commercial EO.Pdf library: a font made from a System.Drawing.Font, and a point
 ' in PDF points.
-Imports PdfSharpCore.Drawing
 
 Namespace Drawing
 

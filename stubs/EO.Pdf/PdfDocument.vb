@@ -1,8 +1,5 @@
 ' Stand-in for the commercial EO.Pdf library (not served by any registry here): the documents,
 ' pages and licence entry point that the program calls, working through PdfSharpCore.
-Imports System.IO
-Imports PdfSharpCore.Drawing
-Imports PdfSharpCore.Pdf.IO
 
 ''' <summary>Keeps the licence key it is handed; it validates nothing.</summary>
 Public NotInheritable Class Runtime
