@@ -56,8 +56,8 @@ Friend Module Ui
     End Sub
 
     ''' <summary>Raises a control's event as the mouse does, through its On... method.</summary>
-    Sub Raise(ByVal Target As Control, ByVal Method As String)
-        Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(Target, {EventArgs.Empty})
+    Sub Raise(ByVal Target As Control, ByVal Method As String, Optional ByVal Args As EventArgs = Nothing)
+        Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {If(Args, EventArgs.Empty)})
     End Sub
 
     Function Find(Of T As Control)(ByVal Parent As Control, ByVal Text As String) As T
