@@ -50,9 +50,10 @@ Friend Module Printed
     End Function
 
     Function Run(ByVal Program As String, ByVal Arguments As String) As String
-        Dim Info As New ProcessStartInfo(Program, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim Info As New ProcessStartInfo(Program, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using Process As Process = Process.Start(Info)
             Dim Output = Process.StandardOutput.ReadToEnd()
+            Process.StandardError.ReadToEnd()
             Process.WaitForExit()
             Return Output
         End Using

@@ -19,7 +19,7 @@ Friend Module Ui
         Return Main
     End Function
 
-    Sub Click(ByVal Target As Control, ByVal ParamArray Steps As Action(Of Form)())
+    Sub Click(ByVal Target As Object, ByVal ParamArray Steps As Action(Of Form)())
         Messages.Clear()
         Unexpected.Clear()
         Answers.Clear()
@@ -32,6 +32,8 @@ Friend Module Ui
             Clock.Start()
             If TypeOf Target Is Button Then
                 CType(Target, Button).PerformClick()
+            ElseIf TypeOf Target Is ToolStripItem Then
+                CType(Target, ToolStripItem).PerformClick()
             ElseIf TypeOf Target Is ListBox Then
                 Raise(Target, "OnDoubleClick")
             Else
