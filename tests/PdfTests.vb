@@ -92,4 +92,43 @@ Public Class PdfTests
         Click(Main.MergePDFFilesToolStripMenuItem, MessageOk)
         Assert.Equal({"No PDF Files Have Been Added To The Project"}, Messages)
     End Sub
+
+    ''' <summary>Double-clicks a file of the list and answers Form5 as a user does.</summary>
+    Private Shared Sub EditFile(ByVal Main As FormMain, ByVal Index As Integer, ByVal Answer As Action(Of Form5))
+        Main.ListBoxPDFFilesInProject.SelectedIndex = Index
+        Click(Main.ListBoxPDFFilesInProject, Sub(d) Answer(CType(d, Form5)))
+    End Sub
+
+    <Fact>
+    Sub EditListRemovesOrMovesAFileOrChangesNothing()
+        Dim Main As FormMain = NewMainForm()
+        Main.ListBoxPDFFilesInProject.Items.AddRange({"a.pdf", "b.pdf", "c.pdf", "d.pdf"})
+        Main.NumericUpDownText.Value = 3
+
+        EditFile(Main, 1, Sub(d)
+                              d.RadioButtonMoveFileUpOrDown.Checked = True
+                              d.NumericUpDown1.Value = d.NumericUpDown1.Maximum
+                              d.ButtonEdit.PerformClick()
+                          End Sub)
+        Assert.Equal({"a.pdf", "c.pdf", "d.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+        Assert.Equal(3D, Main.NumericUpDownText.Value)
+
+        EditFile(Main, 2, Sub(d)
+                              d.RadioButtonMoveFileUpOrDown.Checked = True
+                              d.NumericUpDown1.Value = -1
+                              d.ButtonEdit.PerformClick()
+                          End Sub)
+        Assert.Equal({"a.pdf", "d.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+
+        EditFile(Main, 0, Sub(d) d.ButtonCancel.PerformClick())
+        Assert.Equal({"a.pdf", "d.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+
+        EditFile(Main, 3, Sub(d)
+                              d.RadioButtonRemovePDFFileFromProject.Checked = True
+                              d.ButtonEdit.PerformClick()
+                          End Sub)
+        Assert.Equal({"a.pdf", "d.pdf", "c.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+        Assert.Equal("PDF File Numbering - 3 Files In Project", Main.LabelPDFFileNumbering.Text)
+        Assert.Equal(3D, Main.NumericUpDownText.Value)
+    End Sub
 End Class

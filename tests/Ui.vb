@@ -53,7 +53,9 @@ Friend Module Ui
             Unexpected.Add(Top.Text)
             Top.Close()
         Else
-            Answers.Dequeue()(Top)
+            ' Answered after this tick returns, so that a dialog which the answer opens gets ticks too.
+            Dim Answer As Action(Of Form) = Answers.Dequeue()
+            Top.BeginInvoke(Sub() Answer(Top))
         End If
     End Sub
 
