@@ -131,4 +131,39 @@ Public Class PdfTests
         Assert.Equal("PDF File Numbering - 3 Files In Project", Main.LabelPDFFileNumbering.Text)
         Assert.Equal(3D, Main.NumericUpDownText.Value)
     End Sub
+
+    ''' <summary>Saves a two-page project through the button and gives the words stamped on it.</summary>
+    Private Function SaveTwoPages(ByVal Main As FormMain) As String()
+        Click(Main.AddPDFFileButton, ChooseFiles("Open", MakePdf("two.pdf", 2)))
+        Dim Output As String = Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".pdf")
+        Click(Main.SavePDFButton, ChooseFiles("Save", Output), MessageOk)
+        Return Printed.WordsOf(Output).Select(Function(w) w.Text).ToArray()
+    End Function
+
+    <Fact>
+    Sub NumbersGetLeadingZerosAWiderFieldAndPage()
+        Dim Main As FormMain = NewMainForm()
+        Main.MaskedTextBoxBeginningPageNumber.Text = "7"
+        Main.CheckBoxLeadingZeros.Checked = True
+        Main.ComboBoxNumberFieldDigits.Text = "3"
+        Assert.Equal({"Demo", "007", "Demo", "008"}, SaveTwoPages(Main))
+
+        ' The field widens to the ending number's digits, and stays so.
+        Main.MaskedTextBoxBeginningPageNumber.Text = "7"
+        Main.MaskedTextBoxEndingPageNumber.Text = "1000"
+        Main.ComboBoxNumberFieldDigits.Text = "2"
+        Assert.Equal({"Demo", "0007", "Demo", "0008"}, SaveTwoPages(Main))
+        Assert.Equal("4", Main.ComboBoxNumberFieldDigits.Text)
+
+        ' An unreadable or too wide field falls back to 6 digits; "Page" stands before the number.
+        Main.MaskedTextBoxBeginningPageNumber.Text = "7"
+        Main.ComboBoxNumberFieldDigits.Text = "x"
+        Main.CheckBoxPageText.Checked = True
+        Assert.Equal({"Demo", "Page", "000007", "Demo", "Page", "000008"}, SaveTwoPages(Main))
+        Main.MaskedTextBoxBeginningPageNumber.Text = "7"
+        Main.ComboBoxNumberFieldDigits.Text = "9"
+        Main.RadioButtonLeftEdgeText.Checked = True
+        Main.RadioButtonCenterNumbers.Checked = True
+        Assert.Equal({"Demo", "Page", "000007", "Demo", "Page", "000008"}, SaveTwoPages(Main))
+    End Sub
 End Class
