@@ -1,8 +1,5 @@
 ''' <summary>Jobs 9 and 10: the two label sheets, printed through the PDF printer.</summary>
 Public Class LabelTests
-    ''' <summary>Hundredths of an inch, as the program counts, in the printed PDF's points.</summary>
-    Const Hundredth As Double = 0.72
-
     ''' <summary>Picks the start label in Form2 or Form3 as a user does and presses Print.</summary>
     Private Shared Function StartAt(ByVal Cell As Func(Of Form, Control)) As Action(Of Form)
         Return Sub(d)
@@ -11,10 +8,8 @@ Public Class LabelTests
                End Sub
     End Function
 
-    Private Shared Function PrintWith(ByVal Button As Button, ByVal ParamArray Steps As Action(Of Form)()) As List(Of Word)
-        Printed.Clear()
-        Click(Button, Steps)
-        Return Printed.Pages().Where(Function(w) w.Text <> "Demo").ToList()
+    Private Shared Function NumbersPrintedWith(ByVal Button As Button, ByVal ParamArray Steps As Action(Of Form)()) As List(Of Word)
+        Return PrintWith(Button, Steps).Where(Function(w) w.Text <> "Demo").ToList()
     End Function
 
     ''' <summary>Asserts that a number is centred on the label at that column and row.</summary>
@@ -29,7 +24,7 @@ Public Class LabelTests
         Dim Main As FormMain = NewMainForm()
         Main.RadioButtonLabels1.Checked = True
         Main.MaskedTextBoxBeginningPageNumber.Text = "5"
-        Dim Numbers = PrintWith(Main.ButtonPrintNext, StartAt(Function(d) CType(d, Form2).TextBox6), PrintOk)
+        Dim Numbers = NumbersPrintedWith(Main.ButtonPrintNext, StartAt(Function(d) CType(d, Form2).TextBox6), PrintOk)
         Assert.Equal({"5"}, Numbers.Select(Function(w) w.Text))
         AssertOnLabel(Numbers(0), 2, 2, 175, 50, 25)
         Assert.Equal("7", ezBates_5._2_Demo.My.MyProject.Forms.Form2.MaskedTextBox1.Text)
@@ -37,7 +32,7 @@ Public Class LabelTests
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "1"
         Main.MaskedTextBoxEndingPageNumber.Text = "4"
-        Numbers = PrintWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form2).TextBox79), PrintOk)
+        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form2).TextBox79), PrintOk)
         Assert.Equal({"1", "2", "3", "4"}, Numbers.Select(Function(w) w.Text))
         Assert.Equal({1, 1, 2, 2}, Numbers.Select(Function(w) w.Page))
         AssertOnLabel(Numbers(0), 3, 20, 175, 50, 25)
@@ -51,14 +46,14 @@ Public Class LabelTests
     Sub InchLabelsPrintOnTheChosenLabelAndRunOverSheets()
         Dim Main As FormMain = NewMainForm()
         Main.RadioButtonLabels2.Checked = True
-        Dim Numbers = PrintWith(Main.ButtonPrintNext, StartAt(Function(d) CType(d, Form3).Cells(3)), PrintOk)
+        Dim Numbers = NumbersPrintedWith(Main.ButtonPrintNext, StartAt(Function(d) CType(d, Form3).Cells(3)), PrintOk)
         Assert.Equal({"1"}, Numbers.Select(Function(w) w.Text))
         AssertOnLabel(Numbers(0), 1, 2, 262, 100, 4)
         Assert.Equal("5", ezBates_5._2_Demo.My.MyProject.Forms.Form3.MaskedTextBox1.Text)
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "1"
         Main.MaskedTextBoxEndingPageNumber.Text = "3"
-        Numbers = PrintWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form3).Cells(28)), PrintOk)
+        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form3).Cells(28)), PrintOk)
         Assert.Equal({"1", "2", "3"}, Numbers.Select(Function(w) w.Text))
         Assert.Equal({1, 1, 2}, Numbers.Select(Function(w) w.Page))
         AssertOnLabel(Numbers(0), 2, 10, 262, 100, 4)

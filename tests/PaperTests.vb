@@ -2,21 +2,12 @@
 
 ''' <summary>Paper pages, printed through the PDF printer; positions in points from the page's top-left corner.</summary>
 Public Class PaperTests
-    ''' <summary>Hundredths of an inch, as the program counts, in the printed PDF's points.</summary>
-    Const Hundredth As Double = 0.72
-
-    Private Shared Function PrintWith(ByVal Main As FormMain, ByVal Button As Button, ByVal ParamArray Steps As Action(Of Form)()) As List(Of Word)
-        Printed.Clear()
-        Click(Button, Steps)
-        Return Printed.Pages()
-    End Function
-
     <Fact>
     Sub PrintNextPrintsTheLabelWhereChosenAndSteps()
         Dim Main As FormMain = NewMainForm()
         Main.MaskedTextBoxBeginningPageNumber.Text = "7"
         Main.MaskedTextBoxInchesFromBottom.Text = "0100"
-        Dim Words = PrintWith(Main, Main.ButtonPrintNext, PrintOk)
+        Dim Words = PrintWith(Main.ButtonPrintNext, PrintOk)
 
         Assert.Equal({"Demo", "7"}, Words.Select(Function(w) w.Text))
         ' Right Margin: the label ends 1 inch from the right edge of the 8-1/2 inch page.
@@ -33,7 +24,7 @@ Public Class PaperTests
         Main.NumericUpDownText.Value = -5
         Main.RadioButtonCenterNumbers.Checked = True
         Main.CheckBoxPageText.Checked = True
-        Dim Words = PrintWith(Main, Main.ButtonPrintNext, PrintOk)
+        Dim Words = PrintWith(Main.ButtonPrintNext, PrintOk)
 
         Assert.Equal({"Demo", "Page", "1"}, Words.Select(Function(w) w.Text))
         ' Left Margin moved 5 steps of 1/10 inch to the left: half an inch in.
@@ -47,7 +38,7 @@ Public Class PaperTests
         Dim Main As FormMain = NewMainForm()
         Main.MaskedTextBoxBeginningPageNumber.Text = "3"
         Main.MaskedTextBoxEndingPageNumber.Text = "5"
-        Dim Words = PrintWith(Main, Main.ButtonPrintAll, PrintOk)
+        Dim Words = PrintWith(Main.ButtonPrintAll, PrintOk)
         Assert.Equal({"3", "4", "5"}, Words.Where(Function(w) w.Text <> "Demo").Select(Function(w) w.Text))
         Assert.Equal({1, 2, 3}, Words.Where(Function(w) w.Text <> "Demo").Select(Function(w) w.Page))
         ' Every page's number at the same place.
@@ -56,13 +47,13 @@ Public Class PaperTests
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "9"
         Main.MaskedTextBoxEndingPageNumber.Text = "9"
-        Words = PrintWith(Main, Main.ButtonPrintAll, PrintOk)
+        Words = PrintWith(Main.ButtonPrintAll, PrintOk)
         Assert.Equal({"Demo", "9"}, Words.Select(Function(w) w.Text))
         Assert.Equal("10", Main.MaskedTextBoxBeginningPageNumber.Text)
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "5"
         Main.MaskedTextBoxEndingPageNumber.Text = "3"
-        Words = PrintWith(Main, Main.ButtonPrintAll, PrintOk)
+        Words = PrintWith(Main.ButtonPrintAll, PrintOk)
         Assert.Equal({"5", "4", "3"}, Words.Where(Function(w) w.Text <> "Demo").Select(Function(w) w.Text))
         Assert.Equal("2", Main.MaskedTextBoxEndingPageNumber.Text)
     End Sub
@@ -73,7 +64,7 @@ Public Class PaperTests
         Main.RadioButtonLeftEdgeText.Checked = True
         Main.MaskedTextBoxBeginningPageNumber.Text = "1"
         Main.MaskedTextBoxEndingPageNumber.Text = "2"
-        Dim Words = PrintWith(Main, Main.ButtonPrintAll, PrintOk)
+        Dim Words = PrintWith(Main.ButtonPrintAll, PrintOk)
         Assert.Equal({"Demo", "1", "Demo", "2"}, Words.Select(Function(w) w.Text))
         Assert.InRange(Words(0).Left, 0, 3)
     End Sub

@@ -8,6 +8,15 @@ End Class
 ''' </summary>
 Friend Module Printed
     ReadOnly Folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+    ''' <summary>Hundredths of an inch, as the program counts on paper, in the printed PDF's points.</summary>
+    Friend Const Hundredth As Double = 0.72
+
+    ''' <summary>Clicks a print button, answers its dialogs, and gives the words of the pages printed.</summary>
+    Function PrintWith(ByVal Button As Button, ByVal ParamArray Steps As Action(Of Form)()) As List(Of Word)
+        Clear()
+        Click(Button, Steps)
+        Return Pages()
+    End Function
 
     Sub Clear()
         If Directory.Exists(Folder) Then
