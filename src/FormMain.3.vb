@@ -277,7 +277,7 @@ Partial Public Class FormMain
         ' decrement comes afterwards.
         SetOutputStringNumberOnly()
 
-        TextSize = e.Graphics.MeasureString(OutputStringTextOnly, Drawfont)
+        TextSize = e.Graphics.MeasureString(OutputStringNumberOnly, Drawfont)
         TextWidth = TextSize.Width
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()

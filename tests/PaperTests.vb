@@ -67,6 +67,14 @@ Public Class PaperTests
         Dim Words = PrintWith(Main.ButtonPrintAll, PrintOk)
         Assert.Equal({"Demo", "1", "Demo", "2"}, Words.Select(Function(w) w.Text))
         Assert.InRange(Words(0).Left, 0, 3)
+        ' The numbers end at the Right Margin, counting up and counting down.
+        Assert.All({Words(1), Words(3)}, Sub(w) Assert.InRange(w.Right, 750 * Hundredth - 6, 750 * Hundredth + 1))
+
+        Main.MaskedTextBoxBeginningPageNumber.Text = "2"
+        Main.MaskedTextBoxEndingPageNumber.Text = "1"
+        Words = PrintWith(Main.ButtonPrintAll, PrintOk)
+        Assert.Equal({"Demo", "2", "Demo", "1"}, Words.Select(Function(w) w.Text))
+        Assert.All({Words(1), Words(3)}, Sub(w) Assert.InRange(w.Right, 750 * Hundredth - 6, 750 * Hundredth + 1))
     End Sub
 
     <Fact>
