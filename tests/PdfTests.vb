@@ -115,19 +115,19 @@ Public Class PdfTests
 
         EditFile(Main, 2, Sub(d)
                               d.RadioButtonMoveFileUpOrDown.Checked = True
-                              d.NumericUpDown1.Value = -1
+                              d.NumericUpDown1.Value = d.NumericUpDown1.Minimum
                               d.ButtonEdit.PerformClick()
                           End Sub)
-        Assert.Equal({"a.pdf", "d.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+        Assert.Equal({"d.pdf", "a.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
 
         EditFile(Main, 0, Sub(d) d.ButtonCancel.PerformClick())
-        Assert.Equal({"a.pdf", "d.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+        Assert.Equal({"d.pdf", "a.pdf", "c.pdf", "b.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
 
         EditFile(Main, 3, Sub(d)
                               d.RadioButtonRemovePDFFileFromProject.Checked = True
                               d.ButtonEdit.PerformClick()
                           End Sub)
-        Assert.Equal({"a.pdf", "d.pdf", "c.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
+        Assert.Equal({"d.pdf", "a.pdf", "c.pdf"}, Main.ListBoxPDFFilesInProject.Items.Cast(Of String)())
         Assert.Equal("PDF File Numbering - 3 Files In Project", Main.LabelPDFFileNumbering.Text)
         Assert.Equal(3D, Main.NumericUpDownText.Value)
     End Sub
