@@ -1,5 +1,6 @@
 ''' <summary>Jobs 9 and 10: the two label sheets, printed through the PDF printer.</summary>
 Public Class LabelTests
+    Inherits WindowTest
     ''' <summary>Picks the start label in Form2 or Form3 as a user does and presses Print.</summary>
     Private Shared Function StartAt(ByVal Cell As Func(Of Form, Control)) As Action(Of Form)
         Return Sub(d)

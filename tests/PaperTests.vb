@@ -2,6 +2,7 @@
 
 ''' <summary>Paper pages, printed through the PDF printer; positions in points from the page's top-left corner.</summary>
 Public Class PaperTests
+    Inherits WindowTest
     <Fact>
     Sub PrintNextPrintsTheLabelWhereChosenAndSteps()
         Dim Main As FormMain = NewMainForm()

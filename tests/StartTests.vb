@@ -1,5 +1,6 @@
 ''' <summary>Jobs 1 to 3: the start, the help pages and the exit.</summary>
 Public Class StartTests
+    Inherits WindowTest
     <Fact>
     Sub MyApplicationOpensFormMainWhichFillsItselfOnActivation()
         ezBates_5._2_Demo.My.MyProject.Forms.FormMain = Nothing

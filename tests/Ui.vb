@@ -96,3 +96,20 @@ Friend Module Ui
                End Sub
     End Function
 End Module
+
+''' <summary>
+''' Disposes, after each test, the windows that My.Forms handed out on the test's thread, so that
+''' no dialog is left for the finalizer once its owner and the display are gone.
+''' </summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        With ezBates_5._2_Demo.My.MyProject.Forms
+            .Form2 = Nothing
+            .Form3 = Nothing
+            .Form5 = Nothing
+            .FormMain = Nothing
+        End With
+    End Sub
+End Class
