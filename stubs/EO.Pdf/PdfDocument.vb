@@ -11,7 +11,7 @@ Public NotInheritable Class Runtime
 End Class
 
 Public Class PdfDocument
-    Friend ReadOnly Inner As PdfSharpCore.Pdf.PdfDocument
+    Private ReadOnly Inner As PdfSharpCore.Pdf.PdfDocument
     Public ReadOnly Property Pages As New List(Of PdfPage)
 
     Public Sub New()
