@@ -245,15 +245,14 @@ Partial Public Class FormMain
                     LabelNumber = TempString2
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
                     LabelColumnNumber = LabelNumber - ((LabelRowNumber - 1) * LabelColumns)
+                    PrintDialog1.Document = If(BeginningPageNumber >= EndingPageNumber, PrintDocument3, PrintDocument4)
                     If (PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                         If (BeginningPageNumber >= EndingPageNumber) Then
                             SetOutputString()
-                            PrintDialog1.Document = PrintDocument3
                             PrintDocument3.Print()
                             TempString = Str(LabelNumber)
                             Form2.MaskedTextBox1.Text = Trim(TempString)
                         Else
-                            PrintDialog1.Document = PrintDocument4
                             PrintDocument4.Print()
                             MaskedTextBoxEndingPageNumber.Text = BeginningPageNumberAsString
                             TempString = Str(LabelNumber)
@@ -276,15 +275,14 @@ Partial Public Class FormMain
                     LabelNumber = OutputString
                     LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
                     LabelColumnNumber = LabelNumber - ((LabelRowNumber - 1) * LabelColumns)
+                    PrintDialog1.Document = If(BeginningPageNumber >= EndingPageNumber, PrintDocument3, PrintDocument4)
                     If (PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                         If (BeginningPageNumber >= EndingPageNumber) Then
                             SetOutputString()
-                            PrintDialog1.Document = PrintDocument3
                             PrintDocument3.Print()
                             TempString = Str(LabelNumber)
                             Form3.MaskedTextBox1.Text = Trim(TempString)
                         Else
-                            PrintDialog1.Document = PrintDocument4
                             PrintDocument4.Print()
                             MaskedTextBoxEndingPageNumber.Text = BeginningPageNumberAsString
                             TempString = Str(LabelNumber)

@@ -33,7 +33,10 @@ Public Class LabelTests
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "1"
         Main.MaskedTextBoxEndingPageNumber.Text = "4"
-        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form2).TextBox79), PrintOk)
+        ' The run goes to the printer picked in the print dialog.
+        Dim LastJob As Integer = LastJobOn("PDF2")
+        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form2).TextBox79), PrintOn("PDF2"))
+        Assert.True(LastJobOn("PDF2") > LastJob, "not printed on PDF2")
         Assert.Equal({"1", "2", "3", "4"}, Numbers.Select(Function(w) w.Text))
         Assert.Equal({1, 1, 2, 2}, Numbers.Select(Function(w) w.Page))
         AssertOnLabel(Numbers(0), 3, 20, 175, 50, 25)
@@ -54,7 +57,9 @@ Public Class LabelTests
 
         Main.MaskedTextBoxBeginningPageNumber.Text = "1"
         Main.MaskedTextBoxEndingPageNumber.Text = "3"
-        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form3).Cells(28)), PrintOk)
+        Dim LastJob As Integer = LastJobOn("PDF2")
+        Numbers = NumbersPrintedWith(Main.ButtonPrintAll, StartAt(Function(d) CType(d, Form3).Cells(28)), PrintOn("PDF2"))
+        Assert.True(LastJobOn("PDF2") > LastJob, "not printed on PDF2")
         Assert.Equal({"1", "2", "3"}, Numbers.Select(Function(w) w.Text))
         Assert.Equal({1, 1, 2}, Numbers.Select(Function(w) w.Page))
         AssertOnLabel(Numbers(0), 2, 10, 262, 100, 4)

@@ -18,6 +18,19 @@ Friend Module Printed
         Return Pages()
     End Function
 
+    ''' <summary>Picks a printer in the print dialog and presses OK.</summary>
+    Function PrintOn(ByVal Printer As String) As Action(Of Form)
+        Return Sub(d)
+                   Find(Of GroupBox)(d, "Printer").Controls.OfType(Of ComboBox)().First().SelectedItem = Printer
+                   Press(d, "OK")
+               End Sub
+    End Function
+
+    ''' <summary>The number of the newest job that the printer has completed, or 0.</summary>
+    Function LastJobOn(ByVal Printer As String) As Integer
+        Return Regex.Matches(Run("lpstat", "-W completed -o " & Printer), "^" & Printer & "-(\d+)", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) CInt(m.Groups(1).Value)).DefaultIfEmpty(0).Max()
+    End Function
+
     Sub Clear()
         If Directory.Exists(Folder) Then
             For Each File In Directory.GetFiles(Folder)
