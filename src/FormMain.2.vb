@@ -54,7 +54,7 @@ Partial Public Class FormMain
                 TempString = Strings.Left(TempString2, 4)
             End If
             LabelInchesFromBottom.Text = "Inches From Bottom (Min = 0.0 Max = " + TempString + ")"
-            If (CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
+            If (IsNumeric(MaskedTextBoxInchesFromBottom.Text) AndAlso CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
                 TempNumber2 = TempNumber * 100
                 TempString = Str(TempNumber2)
                 TempString2 = Trim(TempString)
@@ -83,7 +83,7 @@ Partial Public Class FormMain
             TempString = Strings.Left(TempString2, 4)
         End If
         LabelInchesFromBottom.Text = "Inches From Bottom (Min = 0.0 Max = " + TempString + ")"
-        If (CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
+        If (IsNumeric(MaskedTextBoxInchesFromBottom.Text) AndAlso CSng(MaskedTextBoxInchesFromBottom.Text) > TempNumber) Then
             TempNumber2 = TempNumber * 100
             TempString = Str(TempNumber2)
             TempString2 = Trim(TempString)

@@ -113,5 +113,12 @@ Public Class PaperTests
         Dim Bigger As String = Regex.Match(Main.LabelInchesFromBottom.Text, "Max = ([\d.]+)\)").Groups(1).Value
         Assert.True(CDbl(Bigger) < CDbl(Max) - 0.5, Bigger & " should be lower than " & Max)
         Assert.Equal(CDbl(Bigger), CDbl(Main.MaskedTextBoxInchesFromBottom.Text))
+
+        ' A blank field is left blank, and the highest value still follows.
+        Main.MaskedTextBoxInchesFromBottom.Text = ""
+        Main.RadioButtonPaperSize2.Checked = True
+        Assert.Matches("Max = 12\.\d\d\)$", Main.LabelInchesFromBottom.Text)
+        Click(Main.ButtonSelectFont, Sub(d) Press(d, "OK"))
+        Assert.Equal("", Main.MaskedTextBoxInchesFromBottom.Text.Trim(" "c, "."c))
     End Sub
 End Class
