@@ -421,6 +421,7 @@ Partial Public Class FormMain
         SetLocationXY()
 
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush, Drawpoint)
+        SolidBrush.Dispose()
     End Sub
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
@@ -437,6 +438,7 @@ Partial Public Class FormMain
         SetLocationXY()
 
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush, Drawpoint)
+        SolidBrush.Dispose()
 
         BeginningPageNumber = BeginningPageNumber + 1
         TempString = Str(BeginningPageNumber)

@@ -86,6 +86,7 @@ Partial Public Class FormMain
         ' Drawn before the number advances, so this page shows the value that was current when
         ' printing began.
         e.Graphics.DrawString(OutputString, Drawfont, BlackBrush, Drawpoint)
+        BlackBrush.Dispose()
 
 
         ' At either bound the direction flips rather than moving the number, so the same number
@@ -166,6 +167,7 @@ Partial Public Class FormMain
             End If
 
         End While
+        BlackBrush.Dispose()
 
         '  Determine whether or not there are more pages for this print run.
 
@@ -209,6 +211,7 @@ Partial Public Class FormMain
         SetLocationXY()
 
         e.Graphics.DrawString(OutputString, Drawfont, BlackBrush, Drawpoint)
+        BlackBrush.Dispose()
 
         '  Set text box controls to page numbers.
 
@@ -250,6 +253,7 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()
         e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
+        BlackBrush.Dispose()
 
     End Sub
 
@@ -282,6 +286,7 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()
         e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
+        BlackBrush.Dispose()
 
         '  Set text box controls to page numbers.
 
@@ -330,6 +335,7 @@ Partial Public Class FormMain
         SetLocationXYNumberOnly()
 
         e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
+        BlackBrush.Dispose()
 
         '  Set text box controls to page numbers.
 
