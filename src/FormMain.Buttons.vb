@@ -409,7 +409,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim SolidBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -420,12 +420,12 @@ Partial Public Class FormMain
 
         SetLocationXY()
 
-        e.Graphics.DrawString(OutputString, Drawfont, SolidBrush, Drawpoint)
-        SolidBrush.Dispose()
+        e.Graphics.DrawString(OutputString, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
     End Sub
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
-        Dim SolidBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -437,8 +437,8 @@ Partial Public Class FormMain
 
         SetLocationXY()
 
-        e.Graphics.DrawString(OutputString, Drawfont, SolidBrush, Drawpoint)
-        SolidBrush.Dispose()
+        e.Graphics.DrawString(OutputString, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
         BeginningPageNumber = BeginningPageNumber + 1
         TempString = Str(BeginningPageNumber)

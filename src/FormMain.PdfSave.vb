@@ -5,7 +5,7 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
     ' This procedure adds bates numbering to a multiple page pdf file
-    Private Sub PDFButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePDFButton.Click
+    Private Sub SavePDFButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePDFButton.Click
         ' A fixed path that holds the running merge between files. The merge-only handler uses the
         ' same path.
         Dim InputFile As String = "C:\ezbtemp\ezbtempfile.pdf"

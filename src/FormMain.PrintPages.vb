@@ -7,7 +7,7 @@ Partial Public Class FormMain
     ''' handler doesn't rebuild it.
     ''' </summary>
     Private Sub PrintDocument3_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         '  Print one page for each page number in the range.
 
@@ -85,8 +85,8 @@ Partial Public Class FormMain
 
         ' Drawn before the number advances, so this page shows the value that was current when
         ' printing began.
-        e.Graphics.DrawString(OutputString, Drawfont, BlackBrush, Drawpoint)
-        BlackBrush.Dispose()
+        e.Graphics.DrawString(OutputString, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
 
         ' At either bound the direction flips rather than moving the number, so the same number
@@ -126,7 +126,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub PrintDocument4_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -148,7 +148,7 @@ Partial Public Class FormMain
             Drawpoint.X = (LabelColumnNumber * LabelsSpaceBetween) + ((LabelColumnNumber - 1) * LabelWidthInPixels) + ((LabelWidthInPixels - TextWidth) / 2) - LeftHardMargin
             Drawpoint.Y = 50 + ((LabelRowNumber - 1) * LabelHeightInPixels) + (LabelHeightInPixels / 2) - (TextHeight / 2) - BottomHardMargin
 
-            e.Graphics.DrawString(OutputString, Drawfont, BlackBrush, Drawpoint)
+            e.Graphics.DrawString(OutputString, Drawfont, Drawbrush, Drawpoint)
 
             BeginningPageNumber = BeginningPageNumber + 1
             TempString = Str(BeginningPageNumber)
@@ -167,7 +167,7 @@ Partial Public Class FormMain
             End If
 
         End While
-        BlackBrush.Dispose()
+        Drawbrush.Dispose()
 
         '  Determine whether or not there are more pages for this print run.
 
@@ -194,7 +194,7 @@ Partial Public Class FormMain
     ''' the start is 2, which is below the end, so printing stops.
     ''' </summary>
     Private Sub PrintDocument5_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument5.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -210,8 +210,8 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXY()
 
-        e.Graphics.DrawString(OutputString, Drawfont, BlackBrush, Drawpoint)
-        BlackBrush.Dispose()
+        e.Graphics.DrawString(OutputString, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
         '  Set text box controls to page numbers.
 
@@ -235,7 +235,7 @@ Partial Public Class FormMain
     ''' are used as they stand, and neither the counter nor HasMorePages changes here.
     ''' </summary>
     Private Sub PrintDocument6_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument6.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -246,14 +246,14 @@ Partial Public Class FormMain
         TextWidth = TextSize.Width
         TextHeight = TextSize.Height
         SetLocationXY()
-        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, BlackBrush, Drawpoint)
+        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, Drawbrush, Drawpoint)
 
         TextSize = e.Graphics.MeasureString(OutputStringNumberOnly, Drawfont)
         TextWidth = TextSize.Width
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()
-        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
-        BlackBrush.Dispose()
+        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
     End Sub
 
@@ -261,7 +261,7 @@ Partial Public Class FormMain
     ''' Counts down like the single-string handler, but draws the text and the number separately.
     ''' </summary>
     Private Sub PrintDocument7_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument7.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -275,7 +275,7 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXY()
 
-        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, BlackBrush, Drawpoint)
+        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, Drawbrush, Drawpoint)
 
         ' Rebuilt from the start text box, which still holds the number for this page because the
         ' decrement comes afterwards.
@@ -285,8 +285,8 @@ Partial Public Class FormMain
         TextWidth = TextSize.Width
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()
-        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
-        BlackBrush.Dispose()
+        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
         '  Set text box controls to page numbers.
 
@@ -309,7 +309,7 @@ Partial Public Class FormMain
     ''' Counting-up version of the two-string page. For example, start 3 and end 5 print 3, 4 and 5.
     ''' </summary>
     Private Sub PrintDocument8_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument8.PrintPage
-        Dim BlackBrush As New SolidBrush(Drawbrushcolor)
+        Dim Drawbrush As New SolidBrush(Drawbrushcolor)
 
         LeftHardMargin = e.PageSettings.HardMarginX
         BottomHardMargin = e.PageSettings.HardMarginY
@@ -323,7 +323,7 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXY()
 
-        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, BlackBrush, Drawpoint)
+        e.Graphics.DrawString(OutputStringTextOnly, Drawfont, Drawbrush, Drawpoint)
 
         SetOutputStringNumberOnly()
 
@@ -334,8 +334,8 @@ Partial Public Class FormMain
         TextHeight = TextSize.Height
         SetLocationXYNumberOnly()
 
-        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, BlackBrush, Drawpoint)
-        BlackBrush.Dispose()
+        e.Graphics.DrawString(OutputStringNumberOnly, Drawfont, Drawbrush, Drawpoint)
+        Drawbrush.Dispose()
 
         '  Set text box controls to page numbers.
 
