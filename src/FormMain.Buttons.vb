@@ -415,8 +415,8 @@ Partial Public Class FormMain
         BottomHardMargin = e.PageSettings.HardMarginY
 
         TextSize = e.Graphics.MeasureString(OutputString, Drawfont)
-        TextWidth = CInt(TextSize.Width)
-        TextHeight = CInt(TextSize.Height)
+        TextWidth = TextSize.Width
+        TextHeight = TextSize.Height
 
         SetLocationXY()
 
@@ -432,8 +432,8 @@ Partial Public Class FormMain
         SetOutputString()
 
         TextSize = e.Graphics.MeasureString(OutputString, Drawfont)
-        TextWidth = CInt(TextSize.Width)
-        TextHeight = CInt(TextSize.Height)
+        TextWidth = TextSize.Width
+        TextHeight = TextSize.Height
 
         SetLocationXY()
 

@@ -71,7 +71,7 @@ Partial Public Class FormMain
             X = PageWidth - Width
         End If
 
-        Return X + (CSng(Increment.Value) * Inch / 10)
+        Return X + (Increment.Value * Inch / 10)
     End Function
 
     ''' <summary>

@@ -11,7 +11,6 @@ Partial Public Class FormMain
         Dim InputFile As String = "C:\ezbtemp\ezbtempfile.pdf"
         Dim PdfPageNumber As Integer
         Dim OutputFile, StringInputFile, StringInputFile2 As String
-        Dim ArrayString As String() = New String(1) {}
         ContinueFlag = True
 
         'verify beginning and ending page numbers before proceeding
@@ -47,13 +46,13 @@ Partial Public Class FormMain
                     ProgressBar1.PerformStep()
 
                     ' Create a new PDF document object
-                    Dim NewPDFFile As New EO.Pdf.PdfDocument
+                    Dim NewPDFFile As EO.Pdf.PdfDocument
                     ' Load PDF files in the listbox into a single file
                     If ListBoxPDFFilesInProject.Items.Count = 1 Then 'when only one file is added
                         ProgressBar1.PerformStep()
 
-                        Dim PDFFileTwo As New EO.Pdf.PdfDocument
-                        StringInputFile = CType(ListBoxPDFFilesInProject.Items(0), String)
+                        Dim PDFFileTwo As EO.Pdf.PdfDocument
+                        StringInputFile = ListBoxPDFFilesInProject.Items(0)
                         PDFFileTwo = New EO.Pdf.PdfDocument(StringInputFile)
                         ' A single file is still passed through Merge, so both branches leave
                         ' NewPDFFile as a newly merged document rather than the loaded one.
@@ -61,11 +60,11 @@ Partial Public Class FormMain
 
                     Else 'when more than one file is added
 
-                        Dim PDFFileOne As New EO.Pdf.PdfDocument
+                        Dim PDFFileOne As EO.Pdf.PdfDocument
                         Dim PDFFileThree, PDFFileFour As EO.Pdf.PdfDocument
 
                         'add the first file to the project
-                        StringInputFile = CType(ListBoxPDFFilesInProject.Items(0), String)
+                        StringInputFile = ListBoxPDFFilesInProject.Items(0)
                         PDFFileOne = New EO.Pdf.PdfDocument(StringInputFile)
                         NewPDFFile = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFFileOne})
 
@@ -78,7 +77,7 @@ Partial Public Class FormMain
                         For counter = 2 To ListBoxPDFFilesInProject.Items.Count
                             ProgressBar1.PerformStep()
                             StringInputFile = InputFile
-                            StringInputFile2 = CType(ListBoxPDFFilesInProject.Items(counter - 1), String)
+                            StringInputFile2 = ListBoxPDFFilesInProject.Items(counter - 1)
 
                             ' Instantiate the input PDF files
                             PDFFileThree = New EO.Pdf.PdfDocument(StringInputFile)
@@ -247,7 +246,6 @@ Partial Public Class FormMain
         Dim InputFile As String = "C:\ezbtemp\ezbtempfile.pdf"
         Dim OutputFile, StringInputFile, StringInputFile2 As String
 
-        Dim ArrayString As String() = New String(1) {}
         If ListBoxPDFFilesInProject.Items.Count > 0 Then 'check to insure that a file has been loaded into the project
             'set values for the bottom and left boundaries of the work area on the page 
             BottomPageBoundary = 0
@@ -267,22 +265,22 @@ Partial Public Class FormMain
                 ProgressBar1.PerformStep()
 
                 ' Create a new PDF document object
-                Dim NewPDFFile As New EO.Pdf.PdfDocument
+                Dim NewPDFFile As EO.Pdf.PdfDocument
 
                 ' Load PDF files in the listbox into a single file
                 If ListBoxPDFFilesInProject.Items.Count = 1 Then 'when only one file is added
                     ProgressBar1.PerformStep()
 
-                    Dim PDFFileTwo As New EO.Pdf.PdfDocument
-                    StringInputFile = CType(ListBoxPDFFilesInProject.Items(0), String)
+                    Dim PDFFileTwo As EO.Pdf.PdfDocument
+                    StringInputFile = ListBoxPDFFilesInProject.Items(0)
                     PDFFileTwo = New EO.Pdf.PdfDocument(StringInputFile)
                     NewPDFFile = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFFileTwo})
                 Else 'when more than one file is added
-                    Dim PDFFileOne As New EO.Pdf.PdfDocument
+                    Dim PDFFileOne As EO.Pdf.PdfDocument
                     Dim PDFFileThree, PDFFileFour As EO.Pdf.PdfDocument
 
                     'add the first file to the project
-                    StringInputFile = CType(ListBoxPDFFilesInProject.Items(0), String)
+                    StringInputFile = ListBoxPDFFilesInProject.Items(0)
                     PDFFileOne = New EO.Pdf.PdfDocument(StringInputFile)
                     NewPDFFile = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFFileOne})
 
@@ -293,7 +291,7 @@ Partial Public Class FormMain
                     For counter = 2 To ListBoxPDFFilesInProject.Items.Count
                         ProgressBar1.PerformStep()
                         StringInputFile = InputFile
-                        StringInputFile2 = CType(ListBoxPDFFilesInProject.Items(counter - 1), String)
+                        StringInputFile2 = ListBoxPDFFilesInProject.Items(counter - 1)
 
                         ' Instantiate the input PDF files
                         PDFFileThree = New EO.Pdf.PdfDocument(StringInputFile)
