@@ -1,4 +1,4 @@
-''' <summary>Jobs 9 and 10: the two label sheets, printed through the PDF printer.</summary>
+''' <summary>The two label sheets, printed through the PDF printer.</summary>
 Public Class LabelTests
     Inherits WindowTest
     ''' <summary>Picks the start label in Form2 or Form3 as a user does and presses Print.</summary>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 11 to 14: the PDF project list and the two saves, on PDF files the test makes.</summary>
+''' <summary>The PDF project list and the two saves, on PDF files the test makes.</summary>
 Public Class PdfTests
     Inherits WindowTest
     Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ezbates-" & Guid.NewGuid().ToString("N"))).FullName

@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 3: the start, the help pages and the exit.</summary>
+''' <summary>The start, the help pages and the exit.</summary>
 Public Class StartTests
     Inherits WindowTest
     <Fact>
